@@ -5,10 +5,13 @@ Public Class IsTestleri
     Sub Acilis_sifir_gosterir_ve_yalniz_baslat_acik()
         Calistir(Sub(f)
                      Assert.Equal("00:00:00", f.zaman.Text)
-                     Assert.True(f.baslat.Enabled)
-                     Assert.False(f.duraklat.Enabled)
-                     Assert.False(f.durdur.Enabled)
+                     Assert.Equal({True, False, False}, {f.baslat.Enabled, f.duraklat.Enabled, f.durdur.Enabled})
                      Assert.Equal("Gong 1", f.seslerBox.SelectedItem)
+                     ' The start hands this same default instance to My.Application as its main form.
+                     Dim uygulama As Object = Geri_Sayim.My.MyProject.Application
+                     Dim taban As Type = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase)
+                     taban.GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uygulama, Nothing)
+                     Assert.Same(f, taban.GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(uygulama))
                  End Sub)
     End Sub
 
@@ -46,9 +49,7 @@ Public Class IsTestleri
                      f.ayarla_btn.PerformClick()
                      f.baslat.PerformClick()
                      Assert.True(f.Timer1.Enabled)
-                     Assert.False(f.baslat.Enabled)
-                     Assert.True(f.duraklat.Enabled)
-                     Assert.True(f.durdur.Enabled)
+                     Assert.Equal({False, True, True}, {f.baslat.Enabled, f.duraklat.Enabled, f.durdur.Enabled})
                      Tik(f, 2)
                      Assert.Equal("00:00:11", f.zaman.Text)
                      Assert.Equal(Color.Black, f.zaman.ForeColor)
@@ -91,9 +92,7 @@ Public Class IsTestleri
                      Assert.Equal("Süre Bitti", f.zaman.Text)
                      Assert.Equal("Süre Bitti", TamEkran.zaman.Text)
                      Assert.False(f.Timer1.Enabled)
-                     Assert.True(f.baslat.Enabled)
-                     Assert.False(f.duraklat.Enabled)
-                     Assert.False(f.durdur.Enabled)
+                     Assert.Equal({True, False, False}, {f.baslat.Enabled, f.duraklat.Enabled, f.durdur.Enabled})
                      f.baslat.PerformClick()
                      Tik(f)
                      Assert.Equal("00:00:02", f.zaman.Text)

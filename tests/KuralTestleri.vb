@@ -51,21 +51,13 @@ Public Class KuralTestleri
     <Fact>
     Sub Enter_24_ustu_saati_60_ustu_dakika_ve_saniyeyi_siler()
         Calistir(Sub(f)
-                     f.TextBox1.Text = "24"
-                     Assert.True(Tus(f.TextBox1, ChrW(Keys.Return)))
-                     Assert.Equal("24", f.TextBox1.Text)
-                     f.TextBox1.Text = "25"
-                     Tus(f.TextBox1, ChrW(Keys.Return))
-                     Assert.Equal("", f.TextBox1.Text)
-                     f.TextBox2.Text = "60"
-                     Tus(f.TextBox2, ChrW(Keys.Return))
-                     Assert.Equal("60", f.TextBox2.Text)
-                     f.TextBox2.Text = "61"
-                     Tus(f.TextBox2, ChrW(Keys.Return))
-                     Assert.Equal("", f.TextBox2.Text)
-                     f.TextBox3.Text = "61"
-                     Tus(f.TextBox3, ChrW(Keys.Return))
-                     Assert.Equal("", f.TextBox3.Text)
+                     For Each durum In {Tuple.Create(f.TextBox1, "24", "24"), Tuple.Create(f.TextBox1, "25", ""),
+                                        Tuple.Create(f.TextBox2, "60", "60"), Tuple.Create(f.TextBox2, "61", ""),
+                                        Tuple.Create(f.TextBox3, "61", "")}
+                         durum.Item1.Text = durum.Item2
+                         Assert.True(Tus(durum.Item1, ChrW(Keys.Return)))
+                         Assert.Equal(durum.Item3, durum.Item1.Text)
+                     Next
                  End Sub)
     End Sub
 
