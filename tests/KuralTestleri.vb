@@ -6,8 +6,7 @@ Public Class KuralTestleri
         Calistir(Sub(f)
                      f.baslat.PerformClick()
                      Assert.False(f.Timer1.Enabled)
-                     Assert.True(f.baslat.Enabled)
-                     Assert.False(f.duraklat.Enabled)
+                     Assert.Equal({True, False, False}, {f.baslat.Enabled, f.duraklat.Enabled, f.durdur.Enabled})
                  End Sub)
     End Sub
 
