@@ -48,7 +48,7 @@ Public Class anaform
 
     Private Sub baslat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles baslat.Click
         ' Nothing has been set yet, so there is nothing to count down.
-        If sure = 0 Then
+        If ilksure = 0 Then
             Exit Sub
         End If
         ticking = True

@@ -77,6 +77,14 @@ Public Class IsTestleri
                      f.durdur.PerformClick()
                      Assert.False(f.Timer1.Enabled)
                      Assert.Equal("00:00:30", f.zaman.Text)
+                     ' Paused once 00:00:01 is shown, with nothing left to count, Start still resumes.
+                     f.TextBox3.Text = "1"
+                     f.ayarla_btn.PerformClick()
+                     f.baslat.PerformClick()
+                     Tik(f)
+                     f.duraklat.PerformClick()
+                     f.baslat.PerformClick()
+                     Assert.True(f.Timer1.Enabled)
                  End Sub)
     End Sub
 
