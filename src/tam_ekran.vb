@@ -1,7 +1,7 @@
 Public Class tam_ekran
 
     Private Sub tam_ekran_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        If e.KeyChar = Chr(27) Then
+        If e.KeyChar = ChrW(Keys.Escape) Then
             anaform.tamEkran = False
             Me.Close()
         End If
