@@ -146,7 +146,7 @@ Public Class anaform
         End If
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ayarla_btn.Click
+    Private Sub ayarla_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ayarla_btn.Click
         ' The duration cannot change while counting.
         If ticking = True Then Exit Sub
         Dim t1, t2, t3 As Double
@@ -172,7 +172,7 @@ Public Class anaform
         zamanYaz()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_30_sn.Click, Button_5_dk.Click, Button_40_dk.Click, Button_1_dk.Click, Button_3_dk.Click, Button_10_dk.Click, Button_15_dk.Click, Button_20_dk.Click, Button_25_dk.Click, Button_30_dk.Click, Button_2_sa.Click, Button_1_sa.Click
+    Private Sub hazirSure_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_30_sn.Click, Button_5_dk.Click, Button_40_dk.Click, Button_1_dk.Click, Button_3_dk.Click, Button_10_dk.Click, Button_15_dk.Click, Button_20_dk.Click, Button_25_dk.Click, Button_30_dk.Click, Button_2_sa.Click, Button_1_sa.Click
         If ticking = True Then Exit Sub
         Dim dugme As Button = DirectCast(sender, Button)
         Dim dugmeIsmi As String = dugme.Name
