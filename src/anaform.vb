@@ -100,7 +100,7 @@ Public Class anaform
     Private Sub TextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus, TextBox2.GotFocus, TextBox3.GotFocus
         Dim gelenTextBox As TextBox = DirectCast(sender, TextBox)
         ' Clears the Sa, Dk and Sn placeholder text when the box is entered.
-        If gelenTextBox.Text = "Sa" = True Or gelenTextBox.Text = "Dk" = True Or gelenTextBox.Text = "Sn" = True Then
+        If gelenTextBox.Text = "Sa" Or gelenTextBox.Text = "Dk" Or gelenTextBox.Text = "Sn" Then
             gelenTextBox.Text = ""
         End If
     End Sub
