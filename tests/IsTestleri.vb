@@ -121,7 +121,7 @@ Public Class IsTestleri
                                          ilkTik = f.Timer1.Enabled Or f.ticking
                                          Olay(t.zaman, "OnClick", EventArgs.Empty)
                                          ikinciTik = f.Timer1.Enabled And f.ticking
-                                         Olay(t, "OnKeyPress", New KeyPressEventArgs(ChrW(27)))
+                                         Olay(t, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Escape)))
                                      End Sub)
                      f.tamekran_btn.PerformClick()
                      Assert.Equal("00:00:30", gorulen)

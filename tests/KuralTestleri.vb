@@ -70,7 +70,7 @@ Public Class KuralTestleri
                      Dim gorulen As String = Nothing
                      GosterilinceYap(Sub(t)
                                          gorulen = t.zaman.Text
-                                         Olay(t, "OnKeyPress", New KeyPressEventArgs(ChrW(27)))
+                                         Olay(t, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Escape)))
                                      End Sub)
                      Tik(f, 3)
                      Assert.Equal("Süre Bitti", gorulen)
